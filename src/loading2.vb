@@ -1,0 +1,3 @@
+Public NotInheritable Class loading2
+
+End Class
