@@ -22,11 +22,11 @@ Partial Public Class Form1
             ' including all the panels and dialogs declared below.
             MyBase.Dispose(disposing)
             ' Disposing the login form here ties its lifetime to this form, so it does not stay
-            ' alive after this form is closed. My.Forms.login is the default instance. Reading it
-            ' creates a new login form if none exists or the last one was disposed, so this line
+            ' alive after this form is closed. My.Forms.LoginForm1 is the default instance. Reading
+            ' it creates a new login form if none exists or the last one was disposed, so this line
             ' may build an instance only to dispose it. This runs on every Dispose call, including
             ' calls where disposing is False.
-            My.Forms.login.Dispose()
+            My.Forms.LoginForm1.Dispose()
         End Try
     End Sub
 
