@@ -15,10 +15,10 @@ Public Class Form2
             ListBox1.Items.Clear()
             ListBox2.Items.Clear()
             For Each fi In aryFi
-                ListBox1.Items.Add(fi)
+                ListBox1.Items.Add(fi.Name)
             Next fi
             For Each di1 In aryDi
-                ListBox2.Items.Add(di1)
+                ListBox2.Items.Add(di1.Name)
             Next di1
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString)

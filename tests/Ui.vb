@@ -1,6 +1,9 @@
 ' Test helpers: click controls as a user does, and read and close the message boxes that
 ' the program shows (under Mono each is a modal form).
+Imports System.IO
 Imports System.Reflection
+Imports Mono.Unix
+Imports Mono.Unix.Native
 
 Module Ui
     Public ReadOnly Property Forms As Data_Hiding.My.MyProject.MyForms
@@ -16,6 +19,31 @@ Module Ui
     Sub Click(ByVal control As Object)
         Raise(control, "OnClick")
     End Sub
+
+    ' Makes a folder of the test's own holding a.txt and the folder sub, points `temp` at a
+    ' folder beside it, and puts the stand-in cmd.exe on PATH.
+    Function NewFolder() As String
+        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/bin/Debug/net48"))
+        Dim search As String = Environment.GetEnvironmentVariable("PATH")
+        If Not search.StartsWith(stubs) Then Environment.SetEnvironmentVariable("PATH", stubs & ":" & search)
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "datahiding-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(folder, "sub"))
+        File.WriteAllText(Path.Combine(folder, "a.txt"), "secret")
+        Directory.CreateDirectory(folder & ".temp")
+        Environment.SetEnvironmentVariable("temp", folder & ".temp")
+        Return folder
+    End Function
+
+    Function Mode(ByVal item As String) As FileAccessPermissions
+        Return UnixFileSystemInfo.GetFileSystemEntry(item).FileAccessPermissions
+    End Function
+
+    ' The hidden and system flags that attrib keeps in user.DOSATTRIB, as "0x6" for both.
+    Function DosAttributes(ByVal item As String) As String
+        Dim value(15) As Byte
+        Dim length As Long = Syscall.getxattr(item, "user.DOSATTRIB", value, 16UL)
+        Return If(length > 0, Text.Encoding.ASCII.GetString(value, 0, length), "")
+    End Function
 
     ' Runs action and returns the text of every message box it showed, closing each one.
     Function Messages(ByVal action As Action) As List(Of String)
